@@ -41,9 +41,12 @@ Public Class Form1
 
     Private Sub btnOptions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOptions.Click
         OptionsForm.ShowDialog()
+        ' Mono leaves the owner disabled when a dialog ends by Hide(), as Options and About do.
+        Me.Enabled = True
     End Sub
 
     Private Sub btnAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbout.Click
         AboutForm.ShowDialog()
+        Me.Enabled = True
     End Sub
 End Class
